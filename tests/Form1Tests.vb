@@ -53,7 +53,7 @@ Public Class Form1Tests
         Application.DoEvents()
     End Sub
 
-    Private Shared Sub ClickMenu(form As Form, ParamArray path As String())
+    Private Shared Sub ClickMenu(ByVal form As Form, ByVal ParamArray path As String())
         Dim items = form.MainMenuStrip.Items
         Dim item As ToolStripMenuItem = Nothing
         For Each caption In path
@@ -63,7 +63,7 @@ Public Class Form1Tests
         item.PerformClick()
     End Sub
 
-    Private Shared Function Xdotool(arguments As String) As String
+    Private Shared Function Xdotool(ByVal arguments As String) As String
         Dim info As New ProcessStartInfo("xdotool", arguments) With {.UseShellExecute = False, .RedirectStandardOutput = True}
         Using run = Process.Start(info)
             Dim output = run.StandardOutput.ReadToEnd()
